@@ -1,8 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class cmdBorrarTests
 
     Private Shared Function Icono(ByVal boton As cmdBorrar) As Integer
